@@ -36,6 +36,8 @@ Public Class Form1
         If fd.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' This uses the default Form3 instance, so repeated picks reuse one boot window. The
             ' other boot entry creates a new Form3 on each click.
+            strFileName = fd.FileName
+            Form3.FileName = strFileName
             Form3.Show()
         End If
     End Sub

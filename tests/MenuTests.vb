@@ -88,22 +88,28 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub BootFromIsoShowsTheOneDefaultForm3OnOpenAndNoneOnCancel()
-        Dim image = IO.Path.GetTempFileName()
+    Public Sub BootFromIsoShowsTheOneDefaultForm3WithThePickedImageOnOpenAndNoneOnCancel()
+        Dim image = IO.Path.Combine(IO.Path.GetTempPath(), "esx-first.iso")
+        Dim other = IO.Path.Combine(IO.Path.GetTempPath(), "esx-second.iso")
+        IO.File.WriteAllText(image, "")
+        IO.File.WriteAllText(other, "")
         Dim main = StartedForm1()
         Try
             Dim seen As New List(Of String)
             PickFromIsoDialog(main, image, seen)
             Assert.Equal({"Bin Image (*.bin*)", "ISO Image (*.iso*)", "ISO Image (*.iso*)"}, seen)
             Dim boot = Assert.Single(Open(Of esx.Form3)())
-            PickFromIsoDialog(main, image, seen)
+            Assert.Equal(image, boot.FileName)
+            PickFromIsoDialog(main, other, seen)
             Assert.Same(boot, Assert.Single(Open(Of esx.Form3)()))
+            Assert.Equal(other, boot.FileName)
             boot.Close()
             PickFromIsoDialog(main, Nothing, seen)
             Assert.Empty(Open(Of esx.Form3)())
         Finally
             CloseAll()
             IO.File.Delete(image)
+            IO.File.Delete(other)
         End Try
     End Sub
 
