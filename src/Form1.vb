@@ -26,9 +26,9 @@ Public Class Form1
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
         fd.Title = "Open File Dialog"
         fd.InitialDirectory = "C:\users\renbelix\desktop"
-        fd.Filter = "Bin Image (*.bin*)|*.*|ISO Image (*.iso*)|*.*"
-        ' FilterIndex is 1-based, so 2 preselects the ISO entry. Both entries use *.* and list
-        ' every file.
+        fd.Filter = "Bin Image (*.bin*)|*.bin*|ISO Image (*.iso*)|*.iso*"
+        ' FilterIndex is 1-based, so 2 preselects the ISO entry. Each entry lists only the files
+        ' its label names.
         fd.FilterIndex = 2
         ' Puts the process current directory back once the dialog closes.
         fd.RestoreDirectory = True
