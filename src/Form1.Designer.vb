@@ -27,7 +27,7 @@ Partial Class Form1
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenDVDBDROMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BootDVDBDROOMNoXMBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BootFromISOToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RunELFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveDVDBDROMImageToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.AToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
@@ -36,9 +36,9 @@ Partial Class Form1
         Me.SaveStateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PatchesToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
         Me.PatchesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Patches1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GameFixesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GameFixes1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SwithToFullscreenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StopEmulationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -48,7 +48,7 @@ Partial Class Form1
         Me.PS3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MemoryCardsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GraphicsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CoreGSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PluginToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AudioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -81,7 +81,7 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenDVDBDROMToolStripMenuItem, Me.BootDVDBDROOMNoXMBToolStripMenuItem, Me.ToolStripMenuItem1, Me.RunELFToolStripMenuItem, Me.SaveDVDBDROMImageToolStripMenuItem1, Me.AToolStripMenuItem1, Me.LoadStateToolStripMenuItem, Me.SaveStateToolStripMenuItem, Me.PatchesToolStripMenuItem, Me.PatchesToolStripMenuItem1, Me.GameFixesToolStripMenuItem, Me.SwithToFullscreenToolStripMenuItem, Me.StopEmulationToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenDVDBDROMToolStripMenuItem, Me.BootDVDBDROOMNoXMBToolStripMenuItem, Me.BootFromISOToolStripMenuItem, Me.RunELFToolStripMenuItem, Me.SaveDVDBDROMImageToolStripMenuItem1, Me.AToolStripMenuItem1, Me.LoadStateToolStripMenuItem, Me.SaveStateToolStripMenuItem, Me.PatchesToolStripMenuItem, Me.PatchesToolStripMenuItem1, Me.GameFixesToolStripMenuItem, Me.SwithToFullscreenToolStripMenuItem, Me.StopEmulationToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(38, 20)
         Me.FileToolStripMenuItem.Text = "ESX"
@@ -98,11 +98,11 @@ Partial Class Form1
         Me.BootDVDBDROOMNoXMBToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
         Me.BootDVDBDROOMNoXMBToolStripMenuItem.Text = "Boot DVD/BDROOM (No XMB)"
         '
-        'ToolStripMenuItem1
+        'BootFromISOToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(236, 22)
-        Me.ToolStripMenuItem1.Text = "Boot from ISO"
+        Me.BootFromISOToolStripMenuItem.Name = "BootFromISOToolStripMenuItem"
+        Me.BootFromISOToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
+        Me.BootFromISOToolStripMenuItem.Text = "Boot from ISO"
         '
         'RunELFToolStripMenuItem
         '
@@ -147,29 +147,29 @@ Partial Class Form1
         '
         'PatchesToolStripMenuItem1
         '
-        Me.PatchesToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4})
+        Me.PatchesToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Patches1ToolStripMenuItem})
         Me.PatchesToolStripMenuItem1.Name = "PatchesToolStripMenuItem1"
         Me.PatchesToolStripMenuItem1.Size = New System.Drawing.Size(236, 22)
         Me.PatchesToolStripMenuItem1.Text = "Patches"
         '
-        'ToolStripMenuItem4
+        'Patches1ToolStripMenuItem
         '
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(80, 22)
-        Me.ToolStripMenuItem4.Text = "1"
+        Me.Patches1ToolStripMenuItem.Name = "Patches1ToolStripMenuItem"
+        Me.Patches1ToolStripMenuItem.Size = New System.Drawing.Size(80, 22)
+        Me.Patches1ToolStripMenuItem.Text = "1"
         '
         'GameFixesToolStripMenuItem
         '
-        Me.GameFixesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3})
+        Me.GameFixesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GameFixes1ToolStripMenuItem})
         Me.GameFixesToolStripMenuItem.Name = "GameFixesToolStripMenuItem"
         Me.GameFixesToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
         Me.GameFixesToolStripMenuItem.Text = "Game Fixes"
         '
-        'ToolStripMenuItem3
+        'GameFixes1ToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(80, 22)
-        Me.ToolStripMenuItem3.Text = "1"
+        Me.GameFixes1ToolStripMenuItem.Name = "GameFixes1ToolStripMenuItem"
+        Me.GameFixes1ToolStripMenuItem.Size = New System.Drawing.Size(80, 22)
+        Me.GameFixes1ToolStripMenuItem.Text = "1"
         '
         'SwithToFullscreenToolStripMenuItem
         '
@@ -191,7 +191,7 @@ Partial Class Form1
         '
         'ConfigurationToolStripMenuItem
         '
-        Me.ConfigurationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrefrencesToolStripMenuItem, Me.PS3VirtualHDToolStripMenuItem, Me.PS3ToolStripMenuItem, Me.MemoryCardsToolStripMenuItem, Me.AToolStripMenuItem, Me.ToolStripMenuItem2, Me.AudioToolStripMenuItem, Me.ControllerToolStripMenuItem, Me.NetworkToolStripMenuItem, Me.USBDevicesToolStripMenuItem, Me.KernelOptionsToolStripMenuItem})
+        Me.ConfigurationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrefrencesToolStripMenuItem, Me.PS3VirtualHDToolStripMenuItem, Me.PS3ToolStripMenuItem, Me.MemoryCardsToolStripMenuItem, Me.AToolStripMenuItem, Me.GraphicsToolStripMenuItem, Me.AudioToolStripMenuItem, Me.ControllerToolStripMenuItem, Me.NetworkToolStripMenuItem, Me.USBDevicesToolStripMenuItem, Me.KernelOptionsToolStripMenuItem})
         Me.ConfigurationToolStripMenuItem.Name = "ConfigurationToolStripMenuItem"
         Me.ConfigurationToolStripMenuItem.Size = New System.Drawing.Size(93, 20)
         Me.ConfigurationToolStripMenuItem.Text = "Configuration"
@@ -225,12 +225,12 @@ Partial Class Form1
         Me.AToolStripMenuItem.Name = "AToolStripMenuItem"
         Me.AToolStripMenuItem.Size = New System.Drawing.Size(149, 6)
         '
-        'ToolStripMenuItem2
+        'GraphicsToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CoreGSToolStripMenuItem, Me.PluginToolStripMenuItem})
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem2.Text = "Graphics"
+        Me.GraphicsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CoreGSToolStripMenuItem, Me.PluginToolStripMenuItem})
+        Me.GraphicsToolStripMenuItem.Name = "GraphicsToolStripMenuItem"
+        Me.GraphicsToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.GraphicsToolStripMenuItem.Text = "Graphics"
         '
         'CoreGSToolStripMenuItem
         '
@@ -371,7 +371,7 @@ Partial Class Form1
     Friend WithEvents PS3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MemoryCardsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GraphicsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CoreGSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PluginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AudioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -394,9 +394,9 @@ Partial Class Form1
     Friend WithEvents SaveStateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PatchesToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PatchesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Patches1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GameFixesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GameFixes1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StopEmulationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NetworkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -405,7 +405,7 @@ Partial Class Form1
     Friend WithEvents KernelOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SwithToFullscreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CompatibilityListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BootFromISOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveDVDBDROMImageToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 
 End Class

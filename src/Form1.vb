@@ -23,7 +23,7 @@ Public Class Form1
         f3.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub BootFromISOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BootFromISOToolStripMenuItem.Click
         fd.Title = "Open File Dialog"
         fd.InitialDirectory = "C:\users\renbelix\desktop"
         fd.Filter = "Bin Image (*.bin*)|*.bin*|ISO Image (*.iso*)|*.iso*"

@@ -83,7 +83,7 @@ Public Class MenuTests
                 End If
             End Sub
         timer.Start()
-        main.ToolStripMenuItem1.PerformClick()
+        main.BootFromISOToolStripMenuItem.PerformClick()
         timer.Dispose()
     End Sub
 
