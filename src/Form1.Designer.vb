@@ -30,12 +30,12 @@ Partial Class Form1
         Me.BootFromISOToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RunELFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveDVDBDROMImageToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.LoadStateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveSlot1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveStateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PatchesToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
-        Me.PatchesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.PatchesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Patches1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GameFixesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GameFixes1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -47,7 +47,7 @@ Partial Class Form1
         Me.PS3VirtualHDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PS3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MemoryCardsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.GraphicsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CoreGSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PluginToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -81,7 +81,7 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenDVDBDROMToolStripMenuItem, Me.BootDVDBDROOMNoXMBToolStripMenuItem, Me.BootFromISOToolStripMenuItem, Me.RunELFToolStripMenuItem, Me.SaveDVDBDROMImageToolStripMenuItem1, Me.AToolStripMenuItem1, Me.LoadStateToolStripMenuItem, Me.SaveStateToolStripMenuItem, Me.PatchesToolStripMenuItem, Me.PatchesToolStripMenuItem1, Me.GameFixesToolStripMenuItem, Me.SwithToFullscreenToolStripMenuItem, Me.StopEmulationToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenDVDBDROMToolStripMenuItem, Me.BootDVDBDROOMNoXMBToolStripMenuItem, Me.BootFromISOToolStripMenuItem, Me.RunELFToolStripMenuItem, Me.SaveDVDBDROMImageToolStripMenuItem1, Me.ToolStripSeparator1, Me.LoadStateToolStripMenuItem, Me.SaveStateToolStripMenuItem, Me.ToolStripSeparator2, Me.PatchesToolStripMenuItem, Me.GameFixesToolStripMenuItem, Me.SwithToFullscreenToolStripMenuItem, Me.StopEmulationToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(38, 20)
         Me.FileToolStripMenuItem.Text = "ESX"
@@ -116,10 +116,10 @@ Partial Class Form1
         Me.SaveDVDBDROMImageToolStripMenuItem1.Size = New System.Drawing.Size(236, 22)
         Me.SaveDVDBDROMImageToolStripMenuItem1.Text = "Save DVD/BDROM Image"
         '
-        'AToolStripMenuItem1
+        'ToolStripSeparator1
         '
-        Me.AToolStripMenuItem1.Name = "AToolStripMenuItem1"
-        Me.AToolStripMenuItem1.Size = New System.Drawing.Size(233, 6)
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(233, 6)
         '
         'LoadStateToolStripMenuItem
         '
@@ -140,17 +140,17 @@ Partial Class Form1
         Me.SaveStateToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
         Me.SaveStateToolStripMenuItem.Text = "Save State"
         '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(233, 6)
+        '
         'PatchesToolStripMenuItem
         '
+        Me.PatchesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Patches1ToolStripMenuItem})
         Me.PatchesToolStripMenuItem.Name = "PatchesToolStripMenuItem"
-        Me.PatchesToolStripMenuItem.Size = New System.Drawing.Size(233, 6)
-        '
-        'PatchesToolStripMenuItem1
-        '
-        Me.PatchesToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Patches1ToolStripMenuItem})
-        Me.PatchesToolStripMenuItem1.Name = "PatchesToolStripMenuItem1"
-        Me.PatchesToolStripMenuItem1.Size = New System.Drawing.Size(236, 22)
-        Me.PatchesToolStripMenuItem1.Text = "Patches"
+        Me.PatchesToolStripMenuItem.Size = New System.Drawing.Size(236, 22)
+        Me.PatchesToolStripMenuItem.Text = "Patches"
         '
         'Patches1ToolStripMenuItem
         '
@@ -191,7 +191,7 @@ Partial Class Form1
         '
         'ConfigurationToolStripMenuItem
         '
-        Me.ConfigurationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrefrencesToolStripMenuItem, Me.PS3VirtualHDToolStripMenuItem, Me.PS3ToolStripMenuItem, Me.MemoryCardsToolStripMenuItem, Me.AToolStripMenuItem, Me.GraphicsToolStripMenuItem, Me.AudioToolStripMenuItem, Me.ControllerToolStripMenuItem, Me.NetworkToolStripMenuItem, Me.USBDevicesToolStripMenuItem, Me.KernelOptionsToolStripMenuItem})
+        Me.ConfigurationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrefrencesToolStripMenuItem, Me.PS3VirtualHDToolStripMenuItem, Me.PS3ToolStripMenuItem, Me.MemoryCardsToolStripMenuItem, Me.ToolStripSeparator3, Me.GraphicsToolStripMenuItem, Me.AudioToolStripMenuItem, Me.ControllerToolStripMenuItem, Me.NetworkToolStripMenuItem, Me.USBDevicesToolStripMenuItem, Me.KernelOptionsToolStripMenuItem})
         Me.ConfigurationToolStripMenuItem.Name = "ConfigurationToolStripMenuItem"
         Me.ConfigurationToolStripMenuItem.Size = New System.Drawing.Size(93, 20)
         Me.ConfigurationToolStripMenuItem.Text = "Configuration"
@@ -220,10 +220,10 @@ Partial Class Form1
         Me.MemoryCardsToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.MemoryCardsToolStripMenuItem.Text = "Saved Games"
         '
-        'AToolStripMenuItem
+        'ToolStripSeparator3
         '
-        Me.AToolStripMenuItem.Name = "AToolStripMenuItem"
-        Me.AToolStripMenuItem.Size = New System.Drawing.Size(149, 6)
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(149, 6)
         '
         'GraphicsToolStripMenuItem
         '
@@ -369,7 +369,7 @@ Partial Class Form1
     Friend WithEvents PrefrencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PS3VirtualHDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PS3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MemoryCardsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GraphicsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CoreGSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -388,12 +388,12 @@ Partial Class Form1
     Friend WithEvents OpenDVDBDROMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BootDVDBDROOMNoXMBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RunELFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents LoadStateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveSlot1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveStateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PatchesToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents PatchesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PatchesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Patches1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GameFixesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GameFixes1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
